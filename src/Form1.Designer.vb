@@ -106,7 +106,7 @@ Partial Class Form1
         Me.ToolTip1.AutoPopDelay = 100000
         Me.ToolTip1.InitialDelay = 100
         Me.ToolTip1.IsBalloon = True
-        Me.ToolTip1.OwnerDraw = True
+        Me.ToolTip1.OwnerDraw = False
         Me.ToolTip1.ReshowDelay = 200
         Me.ToolTip1.ShowAlways = True
         Me.ToolTip1.StripAmpersands = True

@@ -51,8 +51,8 @@ Public Class Form1
     Public szam_12 As Integer = 0
 
     ''' <summary>
-    ''' Deck folder inserted between "pakli/" and "nagy". It must be empty or end in a backslash:
-    ''' card = "marseille\" with szam_01 = 5 gives "pakli/marseille\nagy5.jpg", and "" gives
+    ''' Deck folder inserted between "pakli/" and "nagy". It must be empty or end in a slash:
+    ''' card = "marseille/" with szam_01 = 5 gives "pakli/marseille/nagy5.jpg", and "" gives
     ''' "pakli/nagy5.jpg".
     ''' </summary>
     Public card As String = ""     'Variable for card
@@ -549,37 +549,37 @@ Public Class Form1
 
     Private Sub MarseilleTarotToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MarseilleTarotToolStripMenuItem.Click
 
-        ' The trailing backslash separates the folder from "nagy". Windows accepts it mixed with
-        ' the forward slash in "pakli/".
-        card = "marseille" & "\"
+        ' The trailing slash separates the folder from "nagy", as in "pakli/". Windows and Mono
+        ' both accept it.
+        card = "marseille" & "/"
         Call kartya()
 
     End Sub
 
     Private Sub CosmicTarotToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CosmicTarotToolStripMenuItem.Click
 
-        card = "cosmic" & "\"
+        card = "cosmic" & "/"
         Call kartya()
 
     End Sub
 
     Private Sub DaVinciTarotToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DaVinciTarotToolStripMenuItem.Click
 
-        card = "davinci" & "\"
+        card = "davinci" & "/"
         Call kartya()
 
     End Sub
 
     Private Sub EgyptianTarotToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EgyptianTarotToolStripMenuItem.Click
 
-        card = "egyptian" & "\"
+        card = "egyptian" & "/"
         Call kartya()
 
     End Sub
 
     Private Sub DecameronTarotToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DecameronTarotToolStripMenuItem.Click
 
-        card = "decameron" & "\"
+        card = "decameron" & "/"
         Call kartya()
 
     End Sub

@@ -86,10 +86,21 @@ Public Class FormTests
         Dim f = Main()
         f.NewCardsToolStripMenuItem.PerformClick()
         Raise(f.PictureBox1, "OnClick")
-        f.ToolStripMenuItem2.PerformClick()
-        Assert.Equal("pakli/nagy" & f.szam_01 & ".jpg", f.kep_01)
+        f.EgyptianTarotToolStripMenuItem.PerformClick()
+        Assert.Equal("pakli/egyptian/nagy" & f.szam_01 & ".jpg", f.kep_01)
         Assert.True(Shows(f.PictureBox1, f.kep_01))
         Assert.True(Shows(f.PictureBox2, "pakli/hatlap" & f.back & ".jpg"))
+        f.ToolStripMenuItem2.PerformClick()
+        Assert.True(Shows(f.PictureBox1, "pakli/nagy" & f.szam_01 & ".jpg"))
+    End Sub
+
+    <Fact> Public Sub HoveringAHouseShowsItsCardText()
+        Dim f = Main()
+        f.NewCardsToolStripMenuItem.PerformClick()
+        Raise(f.PictureBox5, "OnClick")
+        Raise(f.Label5, "OnMouseHover")
+        Assert.Equal(IO.File.ReadAllText("pakli/nagy" & f.szam_05 & ".txt"), f.ToolTip1.GetToolTip(f.Label5))
+        Assert.False(f.ToolTip1.OwnerDraw)
     End Sub
 
     <Fact> Public Sub ExportWritesTheSpreadUnderNobody()
