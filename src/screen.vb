@@ -9,6 +9,15 @@ Partial Class screen
 
     Friend Sub New()
         MyBase.New()
+        InitializeComponent()
+    End Sub
+
+    Private Sub screen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        Label1.Text = My.Application.Info.Title          'Application title
+    End Sub
+
+    Private Sub screen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Click, Label1.Click, Label2.Click
+        Me.Close()            'Skip the splash screen
     End Sub
 
     <System.ComponentModel.EditorBrowsable(System.ComponentModel.EditorBrowsableState.Advanced)> _

@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports tarot.My
-
 ' The jobs of ../shared/JOBS.md, run on the default Form1 that the program itself uses.
 ' One class, so xunit runs these one after another.
 Public Class FormTests
@@ -27,18 +24,30 @@ Public Class FormTests
         Return New PictureBox() {f.PictureBox1, f.PictureBox2, f.PictureBox3, f.PictureBox4, f.PictureBox5, f.PictureBox6, f.PictureBox7, f.PictureBox8, f.PictureBox9, f.PictureBox10, f.PictureBox11, f.PictureBox12}
     End Function
 
+    Private Shared Function Start(ByVal app As tarot.My.MyApplication, ByVal part As String) As Object
+        app.GetType().GetMethod("OnCreate" & part, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(app, Nothing)
+        Return app.GetType().GetProperty(part, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(app, Nothing)
+    End Function
+
     <Fact> Public Sub StartShowsSplashThenTwelveBacks()
         MyProject.Forms.Form1 = Nothing
         Dim app As New tarot.My.MyApplication
-        Dim t = app.GetType()
-        t.GetMethod("OnCreateSplashScreen", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(app, Nothing)
-        Assert.IsType(Of tarot.screen)(app.SplashScreen)
-        t.GetMethod("OnCreateMainForm", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(app, Nothing)
-        Dim f = CType(t.GetProperty("MainForm", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(app, Nothing), tarot.Form1)
+        Dim splash As tarot.screen = Start(app, "SplashScreen")
+        splash.Show()
+        Assert.Equal("Tarot", splash.Label1.Text)
+        splash.Close()
+        Dim f As tarot.Form1 = Start(app, "MainForm")
         Assert.Same(MyProject.Forms.Form1, f)
         f.Show()
         Assert.All(Boxes(f), Sub(b) Assert.True(Shows(b, "pakli/hatlap" & f.back & ".jpg")))
         Assert.Equal(12, Numbers(f).Distinct().Count())
+    End Sub
+
+    <Fact> Public Sub ClickingTheSplashClosesIt()
+        Dim splash As tarot.screen = Start(New tarot.My.MyApplication, "SplashScreen")
+        splash.Show()
+        Raise(splash, "OnClick")
+        Assert.True(splash.IsDisposed)
     End Sub
 
     <Fact> Public Sub NameReplacesTheEntry()
