@@ -67,11 +67,12 @@ Public Class Form1
         ' Paths are relative, so they resolve against the process's current directory, not the
         ' folder of the executable.
         kep_01 = "pakli/" & card & "nagy" & szam_01 & ".jpg"                     'Card picture path
+        PictureBox1.Image.Dispose()
         PictureBox1.Image = Bitmap.FromFile(kep_01)                              'Show card
 
         ' The interpretation path leaves out the deck folder, so every deck shares one text file
         ' per card number.
-        Dim Fs As New IO.FileStream("pakli/nagy" & szam_01 & ".txt", IO.FileMode.Open, IO.FileAccess.Read)
+        Dim Fs As IO.FileStream
         Fs = New IO.FileStream("pakli/nagy" & szam_01 & ".txt", IO.FileMode.Open, IO.FileAccess.Read)
         Dim Tr As New IO.StreamReader(Fs)
         leir_01 = Tr.ReadToEnd
@@ -89,9 +90,10 @@ Public Class Form1
     Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.Click
 
         kep_02 = "pakli/" & card & "nagy" & szam_02 & ".jpg"
+        PictureBox2.Image.Dispose()
         PictureBox2.Image = Bitmap.FromFile(kep_02)
 
-        Dim Fs As New IO.FileStream("pakli/nagy" & szam_02 & ".txt", IO.FileMode.Open, IO.FileAccess.Read)
+        Dim Fs As IO.FileStream
         Fs = New IO.FileStream("pakli/nagy" & szam_02 & ".txt", IO.FileMode.Open, IO.FileAccess.Read)
         Dim Tr As New IO.StreamReader(Fs)
         leir_02 = Tr.ReadToEnd
@@ -105,9 +107,10 @@ Public Class Form1
     Private Sub Picturebox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox3.Click
 
         kep_03 = "pakli/" & card & "nagy" & szam_03 & ".jpg"
+        PictureBox3.Image.Dispose()
         PictureBox3.Image = Bitmap.FromFile(kep_03)
 
-        Dim Fs As New IO.FileStream("pakli/nagy" & szam_03 & ".txt", IO.FileMode.Open, IO.FileAccess.Read)
+        Dim Fs As IO.FileStream
         Fs = New IO.FileStream("pakli/nagy" & szam_03 & ".txt", IO.FileMode.Open, IO.FileAccess.Read)
         Dim Tr As New IO.StreamReader(Fs)
         leir_03 = Tr.ReadToEnd
@@ -121,9 +124,10 @@ Public Class Form1
     Private Sub Picturebox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox4.Click
 
         kep_04 = "pakli/" & card & "nagy" & szam_04 & ".jpg"
+        PictureBox4.Image.Dispose()
         PictureBox4.Image = Bitmap.FromFile(kep_04)
 
-        Dim Fs As New IO.FileStream("pakli/nagy" & szam_04 & ".txt", IO.FileMode.Open, IO.FileAccess.Read)
+        Dim Fs As IO.FileStream
         Fs = New IO.FileStream("pakli/nagy" & szam_04 & ".txt", IO.FileMode.Open, IO.FileAccess.Read)
         Dim Tr As New IO.StreamReader(Fs)
         leir_04 = Tr.ReadToEnd
@@ -137,9 +141,10 @@ Public Class Form1
     Private Sub Picturebox5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox5.Click
 
         kep_05 = "pakli/" & card & "nagy" & szam_05 & ".jpg"
+        PictureBox5.Image.Dispose()
         PictureBox5.Image = Bitmap.FromFile(kep_05)
 
-        Dim Fs As New IO.FileStream("pakli/nagy" & szam_05 & ".txt", IO.FileMode.Open, IO.FileAccess.Read)
+        Dim Fs As IO.FileStream
         Fs = New IO.FileStream("pakli/nagy" & szam_05 & ".txt", IO.FileMode.Open, IO.FileAccess.Read)
         Dim Tr As New IO.StreamReader(Fs)
         leir_05 = Tr.ReadToEnd
@@ -153,9 +158,10 @@ Public Class Form1
     Private Sub Picturebox6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox6.Click
 
         kep_06 = "pakli/" & card & "nagy" & szam_06 & ".jpg"
+        PictureBox6.Image.Dispose()
         PictureBox6.Image = Bitmap.FromFile(kep_06)
 
-        Dim Fs As New IO.FileStream("pakli/nagy" & szam_06 & ".txt", IO.FileMode.Open, IO.FileAccess.Read)
+        Dim Fs As IO.FileStream
         Fs = New IO.FileStream("pakli/nagy" & szam_06 & ".txt", IO.FileMode.Open, IO.FileAccess.Read)
         Dim Tr As New IO.StreamReader(Fs)
         leir_06 = Tr.ReadToEnd
@@ -169,9 +175,10 @@ Public Class Form1
     Private Sub Picturebox7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox7.Click
 
         kep_07 = "pakli/" & card & "nagy" & szam_07 & ".jpg"
+        PictureBox7.Image.Dispose()
         PictureBox7.Image = Bitmap.FromFile(kep_07)
 
-        Dim Fs As New IO.FileStream("pakli/nagy" & szam_07 & ".txt", IO.FileMode.Open, IO.FileAccess.Read)
+        Dim Fs As IO.FileStream
         Fs = New IO.FileStream("pakli/nagy" & szam_07 & ".txt", IO.FileMode.Open, IO.FileAccess.Read)
         Dim Tr As New IO.StreamReader(Fs)
         leir_07 = Tr.ReadToEnd
@@ -185,9 +192,10 @@ Public Class Form1
     Private Sub Picturebox8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox8.Click
 
         kep_08 = "pakli/" & card & "nagy" & szam_08 & ".jpg"
+        PictureBox8.Image.Dispose()
         PictureBox8.Image = Bitmap.FromFile(kep_08)
 
-        Dim Fs As New IO.FileStream("pakli/nagy" & szam_08 & ".txt", IO.FileMode.Open, IO.FileAccess.Read)
+        Dim Fs As IO.FileStream
         Fs = New IO.FileStream("pakli/nagy" & szam_08 & ".txt", IO.FileMode.Open, IO.FileAccess.Read)
         Dim Tr As New IO.StreamReader(Fs)
         leir_08 = Tr.ReadToEnd
@@ -201,9 +209,10 @@ Public Class Form1
     Private Sub Picturebox9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox9.Click
 
         kep_09 = "pakli/" & card & "nagy" & szam_09 & ".jpg"
+        PictureBox9.Image.Dispose()
         PictureBox9.Image = Bitmap.FromFile(kep_09)
 
-        Dim Fs As New IO.FileStream("pakli/nagy" & szam_09 & ".txt", IO.FileMode.Open, IO.FileAccess.Read)
+        Dim Fs As IO.FileStream
         Fs = New IO.FileStream("pakli/nagy" & szam_09 & ".txt", IO.FileMode.Open, IO.FileAccess.Read)
         Dim Tr As New IO.StreamReader(Fs)
         leir_09 = Tr.ReadToEnd
@@ -217,9 +226,10 @@ Public Class Form1
     Private Sub Picturebox10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox10.Click
 
         kep_10 = "pakli/" & card & "nagy" & szam_10 & ".jpg"
+        PictureBox10.Image.Dispose()
         PictureBox10.Image = Bitmap.FromFile(kep_10)
 
-        Dim Fs As New IO.FileStream("pakli/nagy" & szam_10 & ".txt", IO.FileMode.Open, IO.FileAccess.Read)
+        Dim Fs As IO.FileStream
         Fs = New IO.FileStream("pakli/nagy" & szam_10 & ".txt", IO.FileMode.Open, IO.FileAccess.Read)
         Dim Tr As New IO.StreamReader(Fs)
         leir_10 = Tr.ReadToEnd
@@ -233,9 +243,10 @@ Public Class Form1
     Private Sub Picturebox11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox11.Click
 
         kep_11 = "pakli/" & card & "nagy" & szam_11 & ".jpg"
+        PictureBox11.Image.Dispose()
         PictureBox11.Image = Bitmap.FromFile(kep_11)
 
-        Dim Fs As New IO.FileStream("pakli/nagy" & szam_11 & ".txt", IO.FileMode.Open, IO.FileAccess.Read)
+        Dim Fs As IO.FileStream
         Fs = New IO.FileStream("pakli/nagy" & szam_11 & ".txt", IO.FileMode.Open, IO.FileAccess.Read)
         Dim Tr As New IO.StreamReader(Fs)
         leir_11 = Tr.ReadToEnd
@@ -249,9 +260,10 @@ Public Class Form1
     Private Sub Picturebox12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox12.Click
 
         kep_12 = "pakli/" & card & "nagy" & szam_12 & ".jpg"
+        PictureBox12.Image.Dispose()
         PictureBox12.Image = Bitmap.FromFile(kep_12)
 
-        Dim Fs As New IO.FileStream("pakli/nagy" & szam_12 & ".txt", IO.FileMode.Open, IO.FileAccess.Read)
+        Dim Fs As IO.FileStream
         Fs = New IO.FileStream("pakli/nagy" & szam_12 & ".txt", IO.FileMode.Open, IO.FileAccess.Read)
         Dim Tr As New IO.StreamReader(Fs)
         leir_12 = Tr.ReadToEnd
@@ -360,41 +372,53 @@ Public Class Form1
         Call szam()       'Random number
 
         PictureBox1.Enabled = True
+        PictureBox1.Image.Dispose()
         PictureBox1.Image = Bitmap.FromFile("pakli/hatlap" & back & ".jpg")
         ' Clearing the text makes an export taken before revealing write an empty interpretation
         ' for this house. The entered name is kept across deals.
         leir_01 = ""
         PictureBox2.Enabled = True
+        PictureBox2.Image.Dispose()
         PictureBox2.Image = Bitmap.FromFile("pakli/hatlap" & back & ".jpg")
         leir_02 = ""
         PictureBox3.Enabled = True
+        PictureBox3.Image.Dispose()
         PictureBox3.Image = Bitmap.FromFile("pakli/hatlap" & back & ".jpg")
         leir_03 = ""
         PictureBox4.Enabled = True
+        PictureBox4.Image.Dispose()
         PictureBox4.Image = Bitmap.FromFile("pakli/hatlap" & back & ".jpg")
         leir_04 = ""
         PictureBox5.Enabled = True
+        PictureBox5.Image.Dispose()
         PictureBox5.Image = Bitmap.FromFile("pakli/hatlap" & back & ".jpg")
         leir_05 = ""
         PictureBox6.Enabled = True
+        PictureBox6.Image.Dispose()
         PictureBox6.Image = Bitmap.FromFile("pakli/hatlap" & back & ".jpg")
         leir_06 = ""
         PictureBox7.Enabled = True
+        PictureBox7.Image.Dispose()
         PictureBox7.Image = Bitmap.FromFile("pakli/hatlap" & back & ".jpg")
         leir_07 = ""
         PictureBox8.Enabled = True
+        PictureBox8.Image.Dispose()
         PictureBox8.Image = Bitmap.FromFile("pakli/hatlap" & back & ".jpg")
         leir_08 = ""
         PictureBox9.Enabled = True
+        PictureBox9.Image.Dispose()
         PictureBox9.Image = Bitmap.FromFile("pakli/hatlap" & back & ".jpg")
         leir_09 = ""
         PictureBox10.Enabled = True
+        PictureBox10.Image.Dispose()
         PictureBox10.Image = Bitmap.FromFile("pakli/hatlap" & back & ".jpg")
         leir_10 = ""
         PictureBox11.Enabled = True
+        PictureBox11.Image.Dispose()
         PictureBox11.Image = Bitmap.FromFile("pakli/hatlap" & back & ".jpg")
         leir_11 = ""
         PictureBox12.Enabled = True
+        PictureBox12.Image.Dispose()
         PictureBox12.Image = Bitmap.FromFile("pakli/hatlap" & back & ".jpg")
         leir_12 = ""
 
@@ -417,7 +441,7 @@ Public Class Form1
         ' FileMode.Create overwrites an existing file. The name has minute resolution, so a second
         ' export for the same name in the same minute replaces the first. The file goes in the
         ' current directory.
-        Dim Fs As New IO.FileStream(nev & "_" & falj & ".txt", IO.FileMode.Create, IO.FileAccess.Write)
+        Dim Fs As New IO.FileStream(String.Join("-", nev.Split(IO.Path.GetInvalidFileNameChars())) & "_" & falj & ".txt", IO.FileMode.Create, IO.FileAccess.Write)
         Dim Tr As New IO.StreamWriter(Fs)
         Tr.Write("Tarot Astrological Spread " & vbCrLf)                             'Write to file
         Tr.Write(falj & vbCrLf)

@@ -10,6 +10,7 @@ Module Module1
         ' relative path resolves against the working directory. Image.FromFile throws if the file
         ' is missing and keeps the file locked while the image is alive.
         Form1.kep_01 = "pakli/" & Form1.card & "nagy" & Form1.szam_01 & ".jpg"
+        Form1.PictureBox1.Image.Dispose()
         If Form1.Label1.Enabled = True Then
             Form1.PictureBox1.Image = Image.FromFile(Form1.kep_01)
         Else
@@ -17,6 +18,7 @@ Module Module1
         End If
 
         Form1.kep_02 = "pakli/" & Form1.card & "nagy" & Form1.szam_02 & ".jpg"
+        Form1.PictureBox2.Image.Dispose()
         If Form1.Label2.Enabled = True Then
             Form1.PictureBox2.Image = Image.FromFile(Form1.kep_02)
         Else
@@ -24,6 +26,7 @@ Module Module1
         End If
 
         Form1.kep_03 = "pakli/" & Form1.card & "nagy" & Form1.szam_03 & ".jpg"
+        Form1.PictureBox3.Image.Dispose()
         If Form1.Label3.Enabled = True Then
             Form1.PictureBox3.Image = Image.FromFile(Form1.kep_03)
         Else
@@ -31,6 +34,7 @@ Module Module1
         End If
 
         Form1.kep_04 = "pakli/" & Form1.card & "nagy" & Form1.szam_04 & ".jpg"
+        Form1.PictureBox4.Image.Dispose()
         If Form1.Label4.Enabled = True Then
             Form1.PictureBox4.Image = Image.FromFile(Form1.kep_04)
         Else
@@ -38,6 +42,7 @@ Module Module1
         End If
 
         Form1.kep_05 = "pakli/" & Form1.card & "nagy" & Form1.szam_05 & ".jpg"
+        Form1.PictureBox5.Image.Dispose()
         If Form1.Label5.Enabled = True Then
             Form1.PictureBox5.Image = Image.FromFile(Form1.kep_05)
         Else
@@ -45,6 +50,7 @@ Module Module1
         End If
 
         Form1.kep_06 = "pakli/" & Form1.card & "nagy" & Form1.szam_06 & ".jpg"
+        Form1.PictureBox6.Image.Dispose()
         If Form1.Label6.Enabled = True Then
             Form1.PictureBox6.Image = Image.FromFile(Form1.kep_06)
         Else
@@ -52,6 +58,7 @@ Module Module1
         End If
 
         Form1.kep_07 = "pakli/" & Form1.card & "nagy" & Form1.szam_07 & ".jpg"
+        Form1.PictureBox7.Image.Dispose()
         If Form1.Label7.Enabled = True Then
             Form1.PictureBox7.Image = Image.FromFile(Form1.kep_07)
         Else
@@ -59,6 +66,7 @@ Module Module1
         End If
 
         Form1.kep_08 = "pakli/" & Form1.card & "nagy" & Form1.szam_08 & ".jpg"
+        Form1.PictureBox8.Image.Dispose()
         If Form1.Label8.Enabled = True Then
             Form1.PictureBox8.Image = Image.FromFile(Form1.kep_08)
         Else
@@ -66,6 +74,7 @@ Module Module1
         End If
 
         Form1.kep_09 = "pakli/" & Form1.card & "nagy" & Form1.szam_09 & ".jpg"
+        Form1.PictureBox9.Image.Dispose()
         If Form1.Label9.Enabled = True Then
             Form1.PictureBox9.Image = Image.FromFile(Form1.kep_09)
         Else
@@ -73,6 +82,7 @@ Module Module1
         End If
 
         Form1.kep_10 = "pakli/" & Form1.card & "nagy" & Form1.szam_10 & ".jpg"
+        Form1.PictureBox10.Image.Dispose()
         If Form1.Label10.Enabled = True Then
             Form1.PictureBox10.Image = Image.FromFile(Form1.kep_10)
         Else
@@ -80,6 +90,7 @@ Module Module1
         End If
 
         Form1.kep_11 = "pakli/" & Form1.card & "nagy" & Form1.szam_11 & ".jpg"
+        Form1.PictureBox11.Image.Dispose()
         If Form1.Label11.Enabled = True Then
             Form1.PictureBox11.Image = Image.FromFile(Form1.kep_11)
         Else
@@ -87,6 +98,7 @@ Module Module1
         End If
 
         Form1.kep_12 = "pakli/" & Form1.card & "nagy" & Form1.szam_12 & ".jpg"
+        Form1.PictureBox12.Image.Dispose()
         If Form1.Label12.Enabled = True Then
             Form1.PictureBox12.Image = Image.FromFile(Form1.kep_12)
         Else
@@ -104,61 +116,73 @@ Module Module1
     Sub hatlap()
         If Form1.Label1.Enabled = False Then
             Form1.PictureBox1.Enabled = True
+            Form1.PictureBox1.Image.Dispose()
             Form1.PictureBox1.Image = Image.FromFile("pakli/hatlap" & Form1.back & ".jpg")
         End If
 
         If Form1.Label2.Enabled = False Then
             Form1.PictureBox2.Enabled = True
+            Form1.PictureBox2.Image.Dispose()
             Form1.PictureBox2.Image = Image.FromFile("pakli/hatlap" & Form1.back & ".jpg")
         End If
 
         If Form1.Label3.Enabled = False Then
             Form1.PictureBox3.Enabled = True
+            Form1.PictureBox3.Image.Dispose()
             Form1.PictureBox3.Image = Image.FromFile("pakli/hatlap" & Form1.back & ".jpg")
         End If
 
         If Form1.Label4.Enabled = False Then
             Form1.PictureBox4.Enabled = True
+            Form1.PictureBox4.Image.Dispose()
             Form1.PictureBox4.Image = Image.FromFile("pakli/hatlap" & Form1.back & ".jpg")
         End If
 
         If Form1.Label5.Enabled = False Then
             Form1.PictureBox5.Enabled = True
+            Form1.PictureBox5.Image.Dispose()
             Form1.PictureBox5.Image = Image.FromFile("pakli/hatlap" & Form1.back & ".jpg")
         End If
 
         If Form1.Label6.Enabled = False Then
             Form1.PictureBox6.Enabled = True
+            Form1.PictureBox6.Image.Dispose()
             Form1.PictureBox6.Image = Image.FromFile("pakli/hatlap" & Form1.back & ".jpg")
         End If
 
         If Form1.Label7.Enabled = False Then
             Form1.PictureBox7.Enabled = True
+            Form1.PictureBox7.Image.Dispose()
             Form1.PictureBox7.Image = Image.FromFile("pakli/hatlap" & Form1.back & ".jpg")
         End If
 
         If Form1.Label8.Enabled = False Then
             Form1.PictureBox8.Enabled = True
+            Form1.PictureBox8.Image.Dispose()
             Form1.PictureBox8.Image = Image.FromFile("pakli/hatlap" & Form1.back & ".jpg")
         End If
 
         If Form1.Label9.Enabled = False Then
             Form1.PictureBox9.Enabled = True
+            Form1.PictureBox9.Image.Dispose()
             Form1.PictureBox9.Image = Image.FromFile("pakli/hatlap" & Form1.back & ".jpg")
         End If
 
         If Form1.Label10.Enabled = False Then
             Form1.PictureBox10.Enabled = True
+            Form1.PictureBox10.Image.Dispose()
             Form1.PictureBox10.Image = Image.FromFile("pakli/hatlap" & Form1.back & ".jpg")
         End If
 
         If Form1.Label11.Enabled = False Then
             Form1.PictureBox11.Enabled = True
+            Form1.PictureBox11.Image.Dispose()
             Form1.PictureBox11.Image = Image.FromFile("pakli/hatlap" & Form1.back & ".jpg")
         End If
 
         If Form1.Label12.Enabled = False Then
             Form1.PictureBox12.Enabled = True
+            Form1.PictureBox12.Image.Dispose()
             Form1.PictureBox12.Image = Image.FromFile("pakli/hatlap" & Form1.back & ".jpg")
         End If
 
