@@ -26,8 +26,7 @@ Partial Class screen
             If Object.ReferenceEquals(resourceMan, Nothing) Then
                 ' The base name must match this form's embedded resources, or the first lookup
                 ' throws MissingManifestResourceException.
-                Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("tarot.screen", GetType(screen).Assembly)
-                resourceMan = temp
+                resourceMan = New Global.System.Resources.ResourceManager("tarot.screen", GetType(screen).Assembly)
             End If
             Return resourceMan
         End Get
